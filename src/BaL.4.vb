@@ -403,6 +403,131 @@ Partial Public Class BaL
         If TextBoxPOSregBAL.Text = "32" Then comboBoxRegPosition.Text = "SW"
     End Sub
 
+    ''' <summary>
+    ''' The stored match value selects ComboBoxMatch: the value is the index, as the Save menu
+    ''' writes it. A value with no item leaves the combo box as it was.
+    ''' </summary>
+    Private Sub TextBoxMatch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxMatch.TextChanged
+        If TextBoxMatch.Text = "0" Then ComboBoxMatch.SelectedIndex = 0
+        If TextBoxMatch.Text = "1" Then ComboBoxMatch.SelectedIndex = 1
+        If TextBoxMatch.Text = "2" Then ComboBoxMatch.SelectedIndex = 2
+        If TextBoxMatch.Text = "3" Then ComboBoxMatch.SelectedIndex = 3
+        If TextBoxMatch.Text = "4" Then ComboBoxMatch.SelectedIndex = 4
+        If TextBoxMatch.Text = "5" Then ComboBoxMatch.SelectedIndex = 5
+    End Sub
+
+    ''' <summary>
+    ''' Same for the time: the value is the index of ComboBoxTime.
+    ''' </summary>
+    Private Sub TextBoxTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxTime.TextChanged
+        If TextBoxTime.Text = "0" Then ComboBoxTime.SelectedIndex = 0
+        If TextBoxTime.Text = "1" Then ComboBoxTime.SelectedIndex = 1
+        If TextBoxTime.Text = "2" Then ComboBoxTime.SelectedIndex = 2
+        If TextBoxTime.Text = "3" Then ComboBoxTime.SelectedIndex = 3
+        If TextBoxTime.Text = "4" Then ComboBoxTime.SelectedIndex = 4
+        If TextBoxTime.Text = "5" Then ComboBoxTime.SelectedIndex = 5
+    End Sub
+
+    ''' <summary>
+    ''' Inverted, as the Save menu stores it: 1 selects index 0 and 0 selects index 1.
+    ''' </summary>
+    Private Sub TextBoxClassic_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxClassic.TextChanged
+        If TextBoxClassic.Text = "1" Then ComboBoxClassic.SelectedIndex = 0
+        If TextBoxClassic.Text = "0" Then ComboBoxClassic.SelectedIndex = 1
+    End Sub
+
+    ''' <summary>
+    ''' The value is the index of ComboBoxGeld.
+    ''' </summary>
+    Private Sub TextBoxGeld_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxGeld.TextChanged
+        If TextBoxGeld.Text = "0" Then ComboBoxGeld.SelectedIndex = 0
+        If TextBoxGeld.Text = "1" Then ComboBoxGeld.SelectedIndex = 1
+        If TextBoxGeld.Text = "2" Then ComboBoxGeld.SelectedIndex = 2
+        If TextBoxGeld.Text = "3" Then ComboBoxGeld.SelectedIndex = 3
+    End Sub
+
+    ''' <summary>
+    ''' Inverted: 1 selects index 0 and 0 selects index 1.
+    ''' </summary>
+    Private Sub TextBoxZurücksetzen_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxZurücksetzen.TextChanged
+        If TextBoxZurücksetzen.Text = "1" Then ComboBoxZurücksetzen.SelectedIndex = 0
+        If TextBoxZurücksetzen.Text = "0" Then ComboBoxZurücksetzen.SelectedIndex = 1
+    End Sub
+
+    ''' <summary>
+    ''' The stored value is 2 minus the index: 2, 1 and 0 select index 0, 1 and 2.
+    ''' </summary>
+    Private Sub TextBoxMarket_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxMarket.TextChanged
+        If TextBoxMarket.Text = "2" Then ComboBoxMarket.SelectedIndex = 0
+        If TextBoxMarket.Text = "1" Then ComboBoxMarket.SelectedIndex = 1
+        If TextBoxMarket.Text = "0" Then ComboBoxMarket.SelectedIndex = 2
+    End Sub
+
+    ''' <summary>
+    ''' Selects the nationality item of the stored code. The items are the codes, each at the
+    ''' index of its own value.
+    ''' </summary>
+    Private Sub TextBoxNationalityBAL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxNationalityBAL.TextChanged
+        Dim code As Integer = comboBoxNationality.FindStringExact(TextBoxNationalityBAL.Text)
+        If code >= 0 Then comboBoxNationality.SelectedIndex = code
+    End Sub
+
+    ''' <summary>
+    ''' Splits the stored byte at 12444 into injury tolerance (bits 6 and 7: 128, 64 or 0) and weak
+    ''' foot frequency (bits 3 to 5: 0 to 56), the two values that the Save menu adds up.
+    ''' </summary>
+    Private Sub TextBoxInjuryAbgabe_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxInjuryAbgabe.TextChanged
+        TextBoxInjuryBAL.Text = CInt(Val(TextBoxInjuryAbgabe.Text)) And &HC0
+        TextBoxFootFreq.Text = CInt(Val(TextBoxInjuryAbgabe.Text)) And &H38
+    End Sub
+
+    ''' <summary>
+    ''' 128 selects injury tolerance A, 64 selects B and 0 selects C.
+    ''' </summary>
+    Private Sub TextBoxInjuryBAL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxInjuryBAL.TextChanged
+        If TextBoxInjuryBAL.Text = "128" Then comboBoxInjuryTolerancy.SelectedIndex = 0
+        If TextBoxInjuryBAL.Text = "64" Then comboBoxInjuryTolerancy.SelectedIndex = 1
+        If TextBoxInjuryBAL.Text = "0" Then comboBoxInjuryTolerancy.SelectedIndex = 2
+    End Sub
+
+    ''' <summary>
+    ''' The weak foot frequency is stored as the index times 8.
+    ''' </summary>
+    Private Sub TextBoxFootFreq_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxFootFreq.TextChanged
+        If TextBoxFootFreq.Text = "0" Then comboBoxWeakFootFreq.SelectedIndex = 0
+        If TextBoxFootFreq.Text = "8" Then comboBoxWeakFootFreq.SelectedIndex = 1
+        If TextBoxFootFreq.Text = "16" Then comboBoxWeakFootFreq.SelectedIndex = 2
+        If TextBoxFootFreq.Text = "24" Then comboBoxWeakFootFreq.SelectedIndex = 3
+        If TextBoxFootFreq.Text = "32" Then comboBoxWeakFootFreq.SelectedIndex = 4
+        If TextBoxFootFreq.Text = "40" Then comboBoxWeakFootFreq.SelectedIndex = 5
+        If TextBoxFootFreq.Text = "48" Then comboBoxWeakFootFreq.SelectedIndex = 6
+        If TextBoxFootFreq.Text = "56" Then comboBoxWeakFootFreq.SelectedIndex = 7
+    End Sub
+
+    ''' <summary>
+    ''' Splits the stored byte at 12445 into condition (bits 0 to 2), which selects its index of
+    ''' comboBoxCondition here, and weak foot accuracy (bits 3 to 5).
+    ''' </summary>
+    Private Sub TextBoxConditionAbgabe_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxConditionAbgabe.TextChanged
+        TextBoxCondition.Text = CInt(Val(TextBoxConditionAbgabe.Text)) And 7
+        comboBoxCondition.SelectedIndex = CInt(TextBoxCondition.Text)
+        TextBoxFootAcc.Text = CInt(Val(TextBoxConditionAbgabe.Text)) And &H38
+    End Sub
+
+    ''' <summary>
+    ''' The weak foot accuracy is stored as the index times 8.
+    ''' </summary>
+    Private Sub TextBoxFootAcc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxFootAcc.TextChanged
+        If TextBoxFootAcc.Text = "0" Then comboBoxWeakFootAcc.SelectedIndex = 0
+        If TextBoxFootAcc.Text = "8" Then comboBoxWeakFootAcc.SelectedIndex = 1
+        If TextBoxFootAcc.Text = "16" Then comboBoxWeakFootAcc.SelectedIndex = 2
+        If TextBoxFootAcc.Text = "24" Then comboBoxWeakFootAcc.SelectedIndex = 3
+        If TextBoxFootAcc.Text = "32" Then comboBoxWeakFootAcc.SelectedIndex = 4
+        If TextBoxFootAcc.Text = "40" Then comboBoxWeakFootAcc.SelectedIndex = 5
+        If TextBoxFootAcc.Text = "48" Then comboBoxWeakFootAcc.SelectedIndex = 6
+        If TextBoxFootAcc.Text = "56" Then comboBoxWeakFootAcc.SelectedIndex = 7
+    End Sub
+
     Private Sub checkBoxPosCF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         comboBoxRegPosition.Text = "CF"
     End Sub

@@ -18,6 +18,82 @@ Partial Public Class BaL
 
 #End Region
 
+#Region " Verzeichnis Open_Menu"
+    ''' <summary>
+    ''' Reads back every field that the Save menu writes, at the same offsets, into the box that the
+    ''' Save menu takes it from or into the raw box that feeds that box. Then the editing groups and
+    ''' the save item are unlocked.
+    ''' </summary>
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        Dim ofd As New OpenFileDialog
+        If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
+        textBoxPfadML.Text = ofd.FileName
+        Dim br As New BinaryReader(File.Open(textBoxPfadML.Text, FileMode.Open))
+
+        'Player Name: up to the first 0, at most 32 bytes
+        br.BaseStream.Position = 277
+        Dim playerName() As Byte = br.ReadBytes(32)
+        Dim nameLength As Integer = Array.IndexOf(playerName, CByte(0))
+        If nameLength < 0 Then nameLength = playerName.Length
+        textBoxPlayerName.Text = UTF8.GetString(playerName, 0, nameLength)
+
+        ' Bytes 12418 to 12429. A ticked position's byte carries 128: the ability box takes it off,
+        ' and the position box ticks the position.
+        Dim abilities() As TextBox = {textBoxAttack, textBoxDefence, textBoxBalance, textBoxStamina, textBoxSpeed, textBoxAcc, textBoxResponse, textBoxAgility, textBoxDribleAcc, textBoxDribleSpd, textBoxShortPassAcc, textBoxShortPassSpd}
+        Dim positions() As TextBox = {TextBoxPOSGK, TextBoxPOSSW, TextBoxPOSCB, TextBoxPOSSB, TextBoxPOSWB, TextBoxPOSDMF, TextBoxPOSCMF, TextBoxPOSSMF, TextBoxPOSAMF, TextBoxPOSWF, TextBoxPOSSS, TextBoxPOSCF}
+        br.BaseStream.Position = 12418
+        For z21 = 0 To 11
+            Dim skill As Byte = br.ReadByte()
+            abilities(z21).Text = skill
+            positions(z21).Text = skill
+        Next
+
+        ' Bytes 12430 to 12438; byte 12439 is not one of them.
+        br.BaseStream.Position = 12430
+        For Each box As TextBox In {textBoxLongPassAcc, textBoxLongPassSpd, textBoxShotAcc, textBoxShotPwr, textBoxShotTech, textBoxFKAcc, textBoxSwerveCurving, textBoxHeading, textBoxJump}
+            box.Text = br.ReadByte()
+        Next
+
+        ' Bytes 12440 to 12443.
+        br.BaseStream.Position = 12440
+        For Each box As TextBox In {textBoxTechnique, textBoxAgression, textBoxMentality, textBoxGKSkill}
+            box.Text = br.ReadByte()
+        Next
+
+        ' The settings bytes. Each raw box selects its combo box.
+        br.BaseStream.Position = 6212
+        TextBoxMatch.Text = br.ReadByte()
+        br.BaseStream.Position = 6208
+        TextBoxTime.Text = br.ReadByte()
+        br.BaseStream.Position = 6308
+        TextBoxClassic.Text = br.ReadByte()
+        br.BaseStream.Position = 6296
+        TextBoxGeld.Text = br.ReadByte()
+        br.BaseStream.Position = 6232
+        TextBoxZurücksetzen.Text = br.ReadByte()
+        br.BaseStream.Position = 6304
+        TextBoxMarket.Text = br.ReadByte()
+
+        br.BaseStream.Position = 12384
+        TextBoxNationalityBAL.Text = br.ReadInt16()
+
+        ' The packed bytes: injury with weak foot frequency, condition with weak foot accuracy.
+        br.BaseStream.Position = 12444
+        TextBoxInjuryAbgabe.Text = br.ReadByte()
+        br.BaseStream.Position = 12445
+        TextBoxConditionAbgabe.Text = br.ReadByte()
+        br.Close()
+
+        GroupBoxGeneralSettings.Enabled = True
+        GroupBoxBALSettings.Enabled = True
+        groupBoxposition.Enabled = True
+        GroupBoxAbilities.Enabled = True
+        groupBoxBasicSettings.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+    End Sub
+
+#End Region
+
 #Region " Verzeichnis Save_Menu"
     ''' <summary>
     ''' Writes every field into the file first, then recomputes the checksum over the saved bytes.

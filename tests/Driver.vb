@@ -47,6 +47,20 @@ Friend NotInheritable Class Driver
         Ctl(Of ToolStripMenuItem)(menuItem).PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Writes a save file as long as the Save menu needs (it writes up to offset 1847160): zeros
+    ''' but for the given pairs of offset and byte.
+    ''' </summary>
+    Public Shared Function NewSaveFile(ParamArray offsetsAndBytes() As Integer) As String
+        Dim data(1847199) As Byte
+        For i = 0 To offsetsAndBytes.Length - 1 Step 2
+            data(offsetsAndBytes(i)) = CByte(offsetsAndBytes(i + 1))
+        Next
+        Dim path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllBytes(path, data)
+        Return path
+    End Function
+
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If dialog Is Form Then Continue For
