@@ -6,8 +6,10 @@ Partial Public Class BaL
     '   Textboxes Proporties Validation
     '
     '-------------------------------------------------------------------------------
-    Private Sub textBoxAgility_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textBoxAgility.TextChanged
-        ' Runs on every edit of textBoxAgility and rewrites the box in place. Text that is not a
+    Private Sub textBoxAgility_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textBoxAgility.TextChanged, textBoxAttack.TextChanged, textBoxDefence.TextChanged, textBoxBalance.TextChanged, textBoxStamina.TextChanged, textBoxSpeed.TextChanged, textBoxAcc.TextChanged, textBoxResponse.TextChanged
+        ' Runs on every edit of textBoxAgility, textBoxAttack, textBoxDefence, textBoxBalance,
+        ' textBoxStamina, textBoxSpeed, textBoxAcc and textBoxResponse (the ability bytes that carry
+        ' position flags) and rewrites the box in place. Text that is not a
         ' whole number is wiped, values below 1 become 1, and the box is coloured by rating band.
         If TypeOf sender Is TextBox Then
             Dim textBoxChanged As TextBox = DirectCast(sender, TextBox)

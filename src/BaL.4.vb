@@ -528,8 +528,52 @@ Partial Public Class BaL
         If TextBoxFootAcc.Text = "56" Then comboBoxWeakFootAcc.SelectedIndex = 7
     End Sub
 
-    Private Sub checkBoxPosCF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub checkBoxPosCF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosCF.CheckedChanged
         comboBoxRegPosition.Text = "CF"
+    End Sub
+
+    Private Sub checkBoxPosGK_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosGK.CheckedChanged
+        comboBoxRegPosition.Text = "GK"
+    End Sub
+
+    Private Sub checkBoxPosSW_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosSW.CheckedChanged
+        comboBoxRegPosition.Text = "SW"
+    End Sub
+
+    Private Sub checkBoxPosCB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosCB.CheckedChanged
+        comboBoxRegPosition.Text = "CB"
+    End Sub
+
+    Private Sub checkBoxPosSB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosSB.CheckedChanged
+        comboBoxRegPosition.Text = "SB"
+    End Sub
+
+    Private Sub checkBoxPosWB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosWB.CheckedChanged
+        comboBoxRegPosition.Text = "WB"
+    End Sub
+
+    Private Sub checkBoxPosDM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosDM.CheckedChanged
+        comboBoxRegPosition.Text = "DMF"
+    End Sub
+
+    Private Sub checkBoxPosCM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosCM.CheckedChanged
+        comboBoxRegPosition.Text = "CMF"
+    End Sub
+
+    Private Sub checkBoxPosSM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosSM.CheckedChanged
+        comboBoxRegPosition.Text = "SMF"
+    End Sub
+
+    Private Sub checkBoxPosAM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosAM.CheckedChanged
+        comboBoxRegPosition.Text = "AMF"
+    End Sub
+
+    Private Sub checkBoxPosWF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosWF.CheckedChanged
+        comboBoxRegPosition.Text = "WF"
+    End Sub
+
+    Private Sub checkBoxPosSS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBoxPosSS.CheckedChanged
+        comboBoxRegPosition.Text = "SS"
     End Sub
 
 #End Region

@@ -267,10 +267,10 @@ Partial Public Class BaL
         If checkBoxPosAM.Checked = False Then
             ListBoxPlayerPositionen.Items.Add(textBoxDribleAcc.Text)
         End If
-        If checkBoxPosSW.Checked = True Then
+        If checkBoxPosWF.Checked = True Then
             ListBoxPlayerPositionen.Items.Add(CInt(TextBoxPOSWF1.Text) + CInt(textBoxDribleSpd.Text))
         End If
-        If checkBoxPosSW.Checked = False Then
+        If checkBoxPosWF.Checked = False Then
             ListBoxPlayerPositionen.Items.Add(textBoxDribleSpd.Text)
         End If
         If checkBoxPosSS.Checked = True Then
@@ -721,6 +721,256 @@ Partial Public Class BaL
             If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
 
             If TextBoxPOSSW.Text = "8" Then checkBoxPosSW.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosCB instead.
+    ''' </summary>
+    Private Sub TextBoxPOSCB_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSCB.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSCB.Text = "8" Then checkBoxPosCB.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosSB instead.
+    ''' </summary>
+    Private Sub TextBoxPOSSB_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSSB.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSSB.Text = "8" Then checkBoxPosSB.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosWB instead.
+    ''' </summary>
+    Private Sub TextBoxPOSWB_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSWB.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSWB.Text = "8" Then checkBoxPosWB.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosDM instead.
+    ''' </summary>
+    Private Sub TextBoxPOSDMF_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSDMF.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSDMF.Text = "8" Then checkBoxPosDM.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosCM instead.
+    ''' </summary>
+    Private Sub TextBoxPOSCMF_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSCMF.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSCMF.Text = "8" Then checkBoxPosCM.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosSM instead.
+    ''' </summary>
+    Private Sub TextBoxPOSSMF_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSSMF.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSSMF.Text = "8" Then checkBoxPosSM.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosAM instead.
+    ''' </summary>
+    Private Sub TextBoxPOSAMF_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSAMF.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSAMF.Text = "8" Then checkBoxPosAM.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosWF instead.
+    ''' </summary>
+    Private Sub TextBoxPOSWF_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSWF.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSWF.Text = "8" Then checkBoxPosWF.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosSS instead.
+    ''' </summary>
+    Private Sub TextBoxPOSSS_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSSS.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSSS.Text = "8" Then checkBoxPosSS.Checked = True Else Exit Sub
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same rules as TextBoxPOSGK_TextChanged, ticking checkBoxPosCF instead.
+    ''' </summary>
+    Private Sub TextBoxPOSCF_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxPOSCF.TextChanged
+        If Not (TypeOf sender Is TextBox) Then
+        Else
+            Dim textBox As TextBox = CType(sender, TextBox)
+            textBox.BackColor = Color.White
+            Try
+                Int32.Parse(textBox.Text)
+            Catch
+                textBox.Text = ""
+                textBox.BackColor = Color.White
+
+                Exit Sub
+            End Try
+            If textBox.Text = "" Then Exit Sub
+
+            If Int32.Parse(textBox.Text) < 1 Then textBox.Text = "1"
+            If Int32.Parse(textBox.Text) > 99 Then textBox.Text = "8"
+
+            If TextBoxPOSCF.Text = "8" Then checkBoxPosCF.Checked = True Else Exit Sub
 
         End If
     End Sub
