@@ -587,6 +587,32 @@ Partial Public Class BaL
         Application.Exit()
     End Sub
 
+    ''' <summary>
+    ''' Shows README.md, which the build copies next to the program.
+    ''' </summary>
+    Private Sub ReadmeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadmeToolStripMenuItem.Click
+        MessageBox.Show(My.Computer.FileSystem.ReadAllText(IO.Path.Combine(My.Application.Info.DirectoryPath, "README.md")), "Readme")
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MessageBox.Show(Application.ProductName & " " & Application.ProductVersion, "About")
+    End Sub
+
+    ''' <summary>
+    ''' The site items hand their address to the desktop's browser.
+    ''' </summary>
+    Private Sub PesonlinedeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PesonlinedeToolStripMenuItem.Click
+        Process.Start("http://www.pesonline.de")
+    End Sub
+
+    Private Sub ModdingwaycomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModdingwaycomToolStripMenuItem.Click
+        Process.Start("http://www.moddingway.com")
+    End Sub
+
+    Private Sub PescornernetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PescornernetToolStripMenuItem.Click
+        Process.Start("http://www.pescorner.net")
+    End Sub
+
 #End Region
 
 

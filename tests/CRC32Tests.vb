@@ -1,5 +1,3 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class CRC32Tests
     <Fact>
     Public Sub GetCrc32_GivesTheZipChecksumFromTheStreamPosition()
