@@ -89,5 +89,6 @@ Public Class EditAndSaveTests
         Array.Copy(data, 384, covered, 0, covered.Length)
         Assert.Equal(System.IO.Hashing.Crc32.Hash(covered), stored)
         Assert.False(IO.File.Exists("checksum.tmp"))
+        IO.File.Delete(path)
     End Sub
 End Class
