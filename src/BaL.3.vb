@@ -10,7 +10,8 @@ Partial Public Class BaL
         ' Runs on every edit of textBoxAgility, textBoxAttack, textBoxDefence, textBoxBalance,
         ' textBoxStamina, textBoxSpeed, textBoxAcc and textBoxResponse (the ability bytes that carry
         ' position flags) and rewrites the box in place. Text that is not a
-        ' whole number is wiped, values below 1 become 1, and the box is coloured by rating band.
+        ' whole number is wiped, values below 1 become 1, values above 99 become 99, and the box is
+        ' coloured by rating band.
         If TypeOf sender Is TextBox Then
             Dim textBoxChanged As TextBox = DirectCast(sender, TextBox)
             ' The colour is reset first. A value with no band below, such as 1 to 74, or a wiped
@@ -44,7 +45,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -112,7 +113,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -178,7 +179,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -244,7 +245,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -310,7 +311,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -376,7 +377,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -442,7 +443,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -509,7 +510,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -575,7 +576,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -641,7 +642,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -708,7 +709,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.
@@ -775,7 +776,7 @@ Partial Public Class BaL
             End If
 
             If Integer.Parse(textBoxChanged.Text) > 99 Then
-                textBoxChanged.Text = textBoxChanged.Text - &H80
+                textBoxChanged.Text = "99"
             End If
 
             ' Set the background color based on the value.

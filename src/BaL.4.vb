@@ -40,11 +40,9 @@ Partial Public Class BaL
             textbox.Text = "1"
         End If
 
-        ' The text is turned into a number for the subtraction, so 150 becomes 22. For 300 the
-        ' result is 172, and the nested call then takes it down to 44. Entries from 100 to 127 go
-        ' below 1, and the nested call then sets them to 1.
-        If Int32.Parse(textbox.Text) > 99 Then 'kiedy nastąpi zmiana na 9 w miejsce dziesiątek, wartość jest o 128 mniejsze, i tak na każdej pozycji, tu na 8
-            textbox.Text = (textbox.Text - 128)
+        ' Values above 99 become 99.
+        If Int32.Parse(textbox.Text) > 99 Then
+            textbox.Text = "99"
         End If
 
         If Int32.Parse(textbox.Text) < 0 Or Int32.Parse(textbox.Text) > 100 Then
@@ -95,8 +93,8 @@ Partial Public Class BaL
             textbox.Text = "1"
         End If
 
-        If Int32.Parse(textbox.Text) > 99 Then 'kiedy nastąpi zmiana na 9 w miejsce dziesiątek, wartość jest o 128 mniejsze, i tak na każdej pozycji, tu na 8
-            textbox.Text = (textbox.Text - 128)
+        If Int32.Parse(textbox.Text) > 99 Then
+            textbox.Text = "99"
         End If
 
         If Int32.Parse(textbox.Text) < 0 Or Int32.Parse(textbox.Text) > 100 Then
@@ -147,8 +145,8 @@ Partial Public Class BaL
             textbox.Text = "1"
         End If
 
-        If Int32.Parse(textbox.Text) > 99 Then 'kiedy nastąpi zmiana na 9 w miejsce dziesiątek, wartość jest o 128 mniejsze, i tak na każdej pozycji, tu na 8
-            textbox.Text = (textbox.Text - 128)
+        If Int32.Parse(textbox.Text) > 99 Then
+            textbox.Text = "99"
         End If
 
         If Int32.Parse(textbox.Text) < 0 Or Int32.Parse(textbox.Text) > 100 Then
@@ -199,8 +197,8 @@ Partial Public Class BaL
             textbox.Text = "1"
         End If
 
-        If Int32.Parse(textbox.Text) > 99 Then 'kiedy nastąpi zmiana na 9 w miejsce dziesiątek, wartość jest o 128 mniejsze, i tak na każdej pozycji, tu na 8
-            textbox.Text = (textbox.Text - 128)
+        If Int32.Parse(textbox.Text) > 99 Then
+            textbox.Text = "99"
         End If
 
         If Int32.Parse(textbox.Text) < 0 Or Int32.Parse(textbox.Text) > 100 Then
@@ -251,8 +249,8 @@ Partial Public Class BaL
             textbox.Text = "1"
         End If
 
-        If Int32.Parse(textbox.Text) > 99 Then 'kiedy nastąpi zmiana na 9 w miejsce dziesiątek, wartość jest o 128 mniejsze, i tak na każdej pozycji, tu na 8
-            textbox.Text = (textbox.Text - 128)
+        If Int32.Parse(textbox.Text) > 99 Then
+            textbox.Text = "99"
         End If
 
         If Int32.Parse(textbox.Text) < 0 Or Int32.Parse(textbox.Text) > 100 Then
@@ -303,8 +301,8 @@ Partial Public Class BaL
             textbox.Text = "1"
         End If
 
-        If Int32.Parse(textbox.Text) > 99 Then 'kiedy nastąpi zmiana na 9 w miejsce dziesiątek, wartość jest o 128 mniejsze, i tak na każdej pozycji, tu na 8
-            textbox.Text = (textbox.Text - 128)
+        If Int32.Parse(textbox.Text) > 99 Then
+            textbox.Text = "99"
         End If
 
         If Int32.Parse(textbox.Text) < 0 Or Int32.Parse(textbox.Text) > 100 Then
@@ -328,7 +326,7 @@ Partial Public Class BaL
 
     ''' <summary>
     ''' Same rules and bands as the heading box, except that any value above 99 is replaced by 8
-    ''' instead of having 128 subtracted.
+    ''' instead of 99.
     ''' </summary>
     Private Sub textBoxTeamWork_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textBoxTeamWork.TextChanged
         If Not (TypeOf sender Is System.Windows.Forms.TextBox) Then
@@ -357,7 +355,7 @@ Partial Public Class BaL
         End If
 
         If Int32.Parse(textbox.Text) > 99 Then 'kiedy nastąpi zmiana na 9 w miejsce dziesiątek, wartość jest o 128 mniejsze, i tak na każdej pozycji, tu na 8
-            ' Typing 150 here gives 8, where the other ability boxes would give 22.
+            ' Typing 150 here gives 8, where the other ability boxes would give 99.
             textbox.Text = "8"
         End If
 

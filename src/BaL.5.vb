@@ -37,14 +37,14 @@ Partial Public Class BaL
         If nameLength < 0 Then nameLength = playerName.Length
         textBoxPlayerName.Text = UTF8.GetString(playerName, 0, nameLength)
 
-        ' Bytes 12418 to 12429. A ticked position's byte carries 128: the ability box takes it off,
-        ' and the position box ticks the position.
+        ' Bytes 12418 to 12429. A ticked position's byte carries 128: the ability box gets the byte
+        ' without it, and the position box gets the whole byte and ticks the position.
         Dim abilities() As TextBox = {textBoxAttack, textBoxDefence, textBoxBalance, textBoxStamina, textBoxSpeed, textBoxAcc, textBoxResponse, textBoxAgility, textBoxDribleAcc, textBoxDribleSpd, textBoxShortPassAcc, textBoxShortPassSpd}
         Dim positions() As TextBox = {TextBoxPOSGK, TextBoxPOSSW, TextBoxPOSCB, TextBoxPOSSB, TextBoxPOSWB, TextBoxPOSDMF, TextBoxPOSCMF, TextBoxPOSSMF, TextBoxPOSAMF, TextBoxPOSWF, TextBoxPOSSS, TextBoxPOSCF}
         br.BaseStream.Position = 12418
         For z21 = 0 To 11
             Dim skill As Byte = br.ReadByte()
-            abilities(z21).Text = skill
+            abilities(z21).Text = skill And &H7F
             positions(z21).Text = skill
         Next
 

@@ -1,17 +1,20 @@
 Public Class EditAndSaveTests
     <Fact>
-    Public Sub AbilityBoxes_ClearLettersRaiseZeroDropTheFlagAndColourByBand()
+    Public Sub AbilityBoxes_ClearLettersRaiseZeroCapAt99AndColourByBand()
         Driver.Run(
             Sub(d)
-                ' textBoxAttack runs the handler in BaL.3.vb, textBoxHeading the one in BaL.4.vb.
-                For Each name In {"textBoxAttack", "textBoxHeading"}
+                ' Each box runs a handler of its own in BaL.3.vb or BaL.4.vb; textBoxAttack runs
+                ' textBoxAgility's.
+                For Each name In {"textBoxAttack", "textBoxDribleAcc", "textBoxDribleSpd", "textBoxShortPassAcc", "textBoxShortPassSpd", "textBoxLongPassAcc", "textBoxLongPassSpd", "textBoxShotAcc", "textBoxShotPwr", "textBoxShotTech", "textBoxFKAcc", "textBoxSwerveCurving", "textBoxHeading", "textBoxJump", "textBoxTechnique", "textBoxAgression", "textBoxMentality", "textBoxGKSkill"}
                     Dim box As TextBox = d.Ctl(Of TextBox)(name)
                     box.Text = "abc"
                     Assert.Equal("", box.Text)
                     box.Text = "0"
                     Assert.Equal("1", box.Text)
                     box.Text = "150"
-                    Assert.Equal("22", box.Text)
+                    Assert.Equal("99", box.Text)
+                    box.Text = "2000000000"
+                    Assert.Equal("99", box.Text)
                     box.Text = "85"
                     Assert.Equal(Color.Yellow, box.BackColor)
                     box.Text = "96"
