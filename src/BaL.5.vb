@@ -100,8 +100,10 @@ Partial Public Class BaL
     ''' The checksum must come last because it covers the fields written above.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        'Player Data
-        Dim bw As New BinaryWriter(File.Open(textBoxPfadML.Text, FileMode.Open))
+        'Player Data: the fields are written into a copy of the file in memory, which replaces the
+        ' file only once every field is converted. A value that fails leaves the file as it was.
+        Dim bw As New BinaryWriter(New MemoryStream())
+        bw.Write(My.Computer.FileSystem.ReadAllBytes(textBoxPfadML.Text))
 
         'Player Names
 
@@ -212,7 +214,8 @@ Partial Public Class BaL
 
         ' Each pair of checks adds exactly one item, and item N is written to byte 12418 + N, so
         ' the order of these blocks is the byte order. A ticked position adds its bonus to the
-        ' skill value.
+        ' skill value. Items left by a save that failed are cleared first.
+        ListBoxPlayerPositionen.Items.Clear()
         If checkBoxPosGK.Checked = True Then
             ListBoxPlayerPositionen.Items.Add(CInt(TextBoxPOSGK1.Text) + CInt(textBoxAttack.Text))
         End If
@@ -288,8 +291,7 @@ Partial Public Class BaL
         Dim SkillShortPassSpeed As Byte
         For z21 = 0 To 11
             ' Selecting an item makes ListBox.Text return its text, which is how each value is
-            ' read back by index. This relies on the list starting empty; it is cleared only after
-            ' the last group.
+            ' read back by index. This relies on the list starting empty.
             ListBoxPlayerPositionen.SetSelected(z21, True)
             bw.BaseStream.Position = 12418 + (z21 * 1)
             ' CByte throws if the value is outside 0 to 255, for example a bonus of 99 on a skill
@@ -566,8 +568,8 @@ Partial Public Class BaL
         bw.BaseStream.Position = 12445
         tolerancytwo = CByte(CInt(TextBoxCondition.Text) + CInt(TextBoxFootAcc.Text))
         bw.Write(tolerancytwo)
-        ' Closing flushes the writes and releases the file, which File.Open opened without
-        ' sharing. The read below must see the new bytes.
+        ' The copy replaces the file, so the read below sees the new bytes.
+        My.Computer.FileSystem.WriteAllBytes(textBoxPfadML.Text, DirectCast(bw.BaseStream, MemoryStream).ToArray(), False)
         bw.Close()
 
         'Das Checksum File

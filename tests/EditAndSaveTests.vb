@@ -66,6 +66,13 @@ Public Class EditAndSaveTests
                 d.Ctl(Of ComboBox)("comboBoxWeakFootFreq").SelectedIndex = 3
                 d.Ctl(Of ComboBox)("comboBoxCondition").SelectedIndex = 5
                 d.Ctl(Of ComboBox)("comboBoxWeakFootAcc").SelectedIndex = 2
+                ' An empty ability box stops the save before the file is touched; the next save
+                ' writes every byte at its own offset.
+                Dim opened() As Byte = IO.File.ReadAllBytes(path)
+                d.Ctl(Of TextBox)("textBoxAttack").Text = ""
+                Assert.ThrowsAny(Of Exception)(Sub() d.Click("SaveToolStripMenuItem"))
+                Assert.Equal(opened, IO.File.ReadAllBytes(path))
+                d.Ctl(Of TextBox)("textBoxAttack").Text = "1"
                 d.Click("SaveToolStripMenuItem")
                 Assert.Equal({"BAL File saved..."}, d.Messages)
             End Sub)
