@@ -96,13 +96,14 @@ Partial Public Class BaL
 
 #Region " Verzeichnis Save_Menu"
     ''' <summary>
-    ''' Writes every field into the file first, then recomputes the checksum over the saved bytes.
+    ''' Writes every field into a copy of the file first, then recomputes the checksum over it.
     ''' The checksum must come last because it covers the fields written above.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         'Player Data: the fields are written into a copy of the file in memory, which replaces the
-        ' file only once every field is converted. A value that fails leaves the file as it was.
-        Dim bw As New BinaryWriter(New MemoryStream())
+        ' file only once it has its checksum. A value that fails leaves the file as it was.
+        Dim copy As New MemoryStream()
+        Dim bw As New BinaryWriter(copy)
         bw.Write(My.Computer.FileSystem.ReadAllBytes(textBoxPfadML.Text))
 
         'Player Names
@@ -568,12 +569,10 @@ Partial Public Class BaL
         bw.BaseStream.Position = 12445
         tolerancytwo = CByte(CInt(TextBoxCondition.Text) + CInt(TextBoxFootAcc.Text))
         bw.Write(tolerancytwo)
-        ' The copy replaces the file, so the read below sees the new bytes.
-        My.Computer.FileSystem.WriteAllBytes(textBoxPfadML.Text, DirectCast(bw.BaseStream, MemoryStream).ToArray(), False)
         bw.Close()
 
         'Das Checksum File
-        Dim data() As Byte = My.Computer.FileSystem.ReadAllBytes(textBoxPfadML.Text.ToString)
+        Dim data() As Byte = copy.ToArray()
         Dim crc As New CRC32
         Dim checksum As Integer = 0
         ' checksum.tmp is resolved against the current working directory and replaced on each
@@ -612,8 +611,8 @@ Partial Public Class BaL
             data(d) = CByte(Val("&H" & s2))
             d += 1
         Loop
-        ' OpenOrCreate does not truncate, but data has the length just read, so every byte of the
-        ' file is rewritten.
+        ' OpenOrCreate does not truncate, but data is at least as long as the file, so every byte of
+        ' the file is rewritten.
         fs = New FileStream(textBoxPfadML.Text.ToString, FileMode.OpenOrCreate)
         fs.Write(data, 0, data.Length)
         fs.Close()
