@@ -3,8 +3,8 @@ Public Class EditAndSaveTests
     Public Sub AbilityBoxes_ClearLettersRaiseZeroCapAt99AndColourByBand()
         Driver.Run(
             Sub(d)
-                ' Each box runs a handler of its own in BaL.3.vb or BaL.4.vb; textBoxAttack runs
-                ' textBoxAgility's.
+                ' Each box runs a handler of its own in BaL.AbilityBoxes.vb or BaL.BoxesAndMenu.vb;
+                ' textBoxAttack runs textBoxAgility's.
                 For Each name In {"textBoxAttack", "textBoxDribleAcc", "textBoxDribleSpd", "textBoxShortPassAcc", "textBoxShortPassSpd", "textBoxLongPassAcc", "textBoxLongPassSpd", "textBoxShotAcc", "textBoxShotPwr", "textBoxShotTech", "textBoxFKAcc", "textBoxSwerveCurving", "textBoxHeading", "textBoxJump", "textBoxTechnique", "textBoxAgression", "textBoxMentality", "textBoxGKSkill"}
                     Dim box As TextBox = d.Ctl(Of TextBox)(name)
                     box.Text = "abc"
