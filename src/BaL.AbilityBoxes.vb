@@ -75,8 +75,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -141,8 +140,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -207,8 +205,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -273,8 +270,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -339,8 +335,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -405,8 +400,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -471,8 +465,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -538,8 +531,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -604,8 +596,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -670,8 +661,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -737,8 +727,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If
@@ -804,8 +793,7 @@ Partial Public Class BaL
 
                 Case Is > 99
                     ' Too big, truncate it.
-                    Dim aggresiveValue As Integer = 99
-                    textBoxChanged.Text = aggresiveValue.ToString
+                    textBoxChanged.Text = "99"
 
             End Select
         End If

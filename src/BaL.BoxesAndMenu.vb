@@ -15,7 +15,6 @@ Partial Public Class BaL
         End If
 
         Dim textbox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
-        Dim max As Integer
 
         ' The color is reset first so a value that drops out of a band does not keep its old
         ' color. Anything below 75 stays white.
@@ -56,12 +55,8 @@ Partial Public Class BaL
         ElseIf Int32.Parse(textbox.Text) >= 95 And Int32.Parse(textbox.Text) < 100 Then
             textbox.BackColor = Color.Red
         ElseIf Int32.Parse(textbox.Text) > 99 Then
-            max = 99
-            textbox.Text = max.ToString
+            textbox.Text = "99"
         End If
-
-        Exit Sub
-
     End Sub
 
     ''' <summary>
@@ -73,7 +68,6 @@ Partial Public Class BaL
         End If
 
         Dim textbox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
-        Dim max As Integer
 
         textbox.BackColor = Color.White
 
@@ -108,12 +102,8 @@ Partial Public Class BaL
         ElseIf Int32.Parse(textbox.Text) >= 95 And Int32.Parse(textbox.Text) < 100 Then
             textbox.BackColor = Color.Red
         ElseIf Int32.Parse(textbox.Text) > 99 Then
-            max = 99
-            textbox.Text = max.ToString
+            textbox.Text = "99"
         End If
-
-        Exit Sub
-
     End Sub
 
     ''' <summary>
@@ -125,7 +115,6 @@ Partial Public Class BaL
         End If
 
         Dim textbox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
-        Dim max As Integer
 
         textbox.BackColor = Color.White
 
@@ -160,12 +149,8 @@ Partial Public Class BaL
         ElseIf Int32.Parse(textbox.Text) >= 95 And Int32.Parse(textbox.Text) < 100 Then
             textbox.BackColor = Color.Red
         ElseIf Int32.Parse(textbox.Text) > 99 Then
-            max = 99
-            textbox.Text = max.ToString
+            textbox.Text = "99"
         End If
-
-        Exit Sub
-
     End Sub
 
     ''' <summary>
@@ -177,7 +162,6 @@ Partial Public Class BaL
         End If
 
         Dim textbox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
-        Dim max As Integer
 
         textbox.BackColor = Color.White
 
@@ -212,12 +196,8 @@ Partial Public Class BaL
         ElseIf Int32.Parse(textbox.Text) >= 95 And Int32.Parse(textbox.Text) < 100 Then
             textbox.BackColor = Color.Red
         ElseIf Int32.Parse(textbox.Text) > 99 Then
-            max = 99
-            textbox.Text = max.ToString
+            textbox.Text = "99"
         End If
-
-        Exit Sub
-
     End Sub
 
     ''' <summary>
@@ -229,7 +209,6 @@ Partial Public Class BaL
         End If
 
         Dim textbox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
-        Dim max As Integer
 
         textbox.BackColor = Color.White
 
@@ -264,12 +243,8 @@ Partial Public Class BaL
         ElseIf Int32.Parse(textbox.Text) >= 95 And Int32.Parse(textbox.Text) < 100 Then
             textbox.BackColor = Color.Red
         ElseIf Int32.Parse(textbox.Text) > 99 Then
-            max = 99
-            textbox.Text = max.ToString
+            textbox.Text = "99"
         End If
-
-        Exit Sub
-
     End Sub
 
     ''' <summary>
@@ -281,7 +256,6 @@ Partial Public Class BaL
         End If
 
         Dim textbox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
-        Dim max As Integer
 
         textbox.BackColor = Color.White
 
@@ -316,12 +290,8 @@ Partial Public Class BaL
         ElseIf Int32.Parse(textbox.Text) >= 95 And Int32.Parse(textbox.Text) < 100 Then
             textbox.BackColor = Color.Red
         ElseIf Int32.Parse(textbox.Text) > 99 Then
-            max = 99
-            textbox.Text = max.ToString
+            textbox.Text = "99"
         End If
-
-        Exit Sub
-
     End Sub
 
     ''' <summary>
@@ -334,7 +304,6 @@ Partial Public Class BaL
         End If
 
         Dim textbox As System.Windows.Forms.TextBox = CType(sender, System.Windows.Forms.TextBox)
-        Dim max As Integer
 
         textbox.BackColor = Color.White
 
@@ -370,12 +339,8 @@ Partial Public Class BaL
         ElseIf Int32.Parse(textbox.Text) >= 95 And Int32.Parse(textbox.Text) < 100 Then
             textbox.BackColor = Color.Red
         ElseIf Int32.Parse(textbox.Text) > 99 Then
-            max = 99
-            textbox.Text = max.ToString
+            textbox.Text = "99"
         End If
-
-        Exit Sub
-
     End Sub
 #End Region
 
