@@ -289,16 +289,14 @@ Partial Public Class BaL
         If checkBoxPosCF.Checked = False Then
             ListBoxPlayerPositionen.Items.Add(textBoxShortPassSpd.Text)
         End If
-        Dim SkillShortPassSpeed As Byte
         For z21 = 0 To 11
             ' Selecting an item makes ListBox.Text return its text, which is how each value is
             ' read back by index. This relies on the list starting empty.
             ListBoxPlayerPositionen.SetSelected(z21, True)
-            bw.BaseStream.Position = 12418 + (z21 * 1)
+            bw.BaseStream.Position = 12418 + z21
             ' CByte throws if the value is outside 0 to 255, for example a bonus of 99 on a skill
             ' of 200. Non-numeric text also throws.
-            SkillShortPassSpeed = CByte(ListBoxPlayerPositionen.Text)
-            bw.Write(SkillShortPassSpeed)
+            bw.Write(CByte(ListBoxPlayerPositionen.Text))
         Next
 
         ListBoxPlayerPositionen.Items.Clear()
@@ -311,28 +309,24 @@ Partial Public Class BaL
         ListBoxPlayerPositionen.Items.Add(textBoxSwerveCurving.Text)
         ListBoxPlayerPositionen.Items.Add(textBoxHeading.Text)
         ListBoxPlayerPositionen.Items.Add(textBoxJump.Text)
-        Dim SkillLongPassSpeed As Byte
         ' Bytes 12430 to 12438. The next group starts at 12440, so byte 12439 keeps its old value.
         For z22 = 0 To 8
 
             ListBoxPlayerPositionen.SetSelected(z22, True)
-            bw.BaseStream.Position = 12430 + (z22 * 1)
-            SkillLongPassSpeed = CByte(ListBoxPlayerPositionen.Text)
-            bw.Write(SkillLongPassSpeed)
+            bw.BaseStream.Position = 12430 + z22
+            bw.Write(CByte(ListBoxPlayerPositionen.Text))
         Next
         ListBoxPlayerPositionen.Items.Clear()
         ListBoxPlayerPositionen.Items.Add(textBoxTechnique.Text)
         ListBoxPlayerPositionen.Items.Add(textBoxAgression.Text)
         ListBoxPlayerPositionen.Items.Add(textBoxMentality.Text)
         ListBoxPlayerPositionen.Items.Add(textBoxGKSkill.Text)
-        Dim tec As Byte
         ' Bytes 12440 to 12443.
         For t = 0 To 3
 
             ListBoxPlayerPositionen.SetSelected(t, True)
-            bw.BaseStream.Position = 12440 + (t * 1)
-            tec = CByte(ListBoxPlayerPositionen.Text)
-            bw.Write(tec)
+            bw.BaseStream.Position = 12440 + t
+            bw.Write(CByte(ListBoxPlayerPositionen.Text))
         Next
         ListBoxPlayerPositionen.Items.Clear()
 
@@ -538,11 +532,9 @@ Partial Public Class BaL
         If comboBoxWeakFootFreq.SelectedIndex = 7 Then TextBoxFootFreq.Text = "56"
 
         bw.BaseStream.Position = 12444
-        Dim Tolerancy As Byte
         ' The largest sum is 128 + 56 = 184, which fits a byte. The low three bits are always
         ' written as 0.
-        Tolerancy = CByte(CInt(TextBoxInjuryBAL.Text) + CInt(TextBoxFootFreq.Text))
-        bw.Write(Tolerancy)
+        bw.Write(CByte(CInt(TextBoxInjuryBAL.Text) + CInt(TextBoxFootFreq.Text)))
 
 
         ' Condition takes bits 0 to 2 (0 to 7), and weak foot accuracy takes bits 3 to 5 (index
@@ -565,10 +557,8 @@ Partial Public Class BaL
         If comboBoxWeakFootAcc.SelectedIndex = 6 Then TextBoxFootAcc.Text = "48"
         If comboBoxWeakFootAcc.SelectedIndex = 7 Then TextBoxFootAcc.Text = "56"
 
-        Dim tolerancytwo As Byte
         bw.BaseStream.Position = 12445
-        tolerancytwo = CByte(CInt(TextBoxCondition.Text) + CInt(TextBoxFootAcc.Text))
-        bw.Write(tolerancytwo)
+        bw.Write(CByte(CInt(TextBoxCondition.Text) + CInt(TextBoxFootAcc.Text)))
         bw.Close()
 
         'Das Checksum File
@@ -613,7 +603,7 @@ Partial Public Class BaL
         Loop
         ' OpenOrCreate does not truncate, but data is at least as long as the file, so every byte of
         ' the file is rewritten.
-        fs = New FileStream(textBoxPfadML.Text.ToString, FileMode.OpenOrCreate)
+        fs = New FileStream(textBoxPfadML.Text, FileMode.OpenOrCreate)
         fs.Write(data, 0, data.Length)
         fs.Close()
 
