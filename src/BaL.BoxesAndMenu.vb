@@ -351,7 +351,7 @@ Partial Public Class BaL
     ''' (CF), and 199 stands for GK. The match is on the exact text, so "096" or a code with spaces
     ''' sets nothing. An unknown code leaves the previous label in place.
     ''' </summary>
-    Private Sub TextBoxPOSBAL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPOSregBAL.TextChanged
+    Private Sub TextBoxPOSregBAL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPOSregBAL.TextChanged
         If TextBoxPOSregBAL.Text = "199" Then comboBoxRegPosition.Text = "GK"
         If TextBoxPOSregBAL.Text = "192" Then comboBoxRegPosition.Text = "CF"
         If TextBoxPOSregBAL.Text = "176" Then comboBoxRegPosition.Text = "SS"

@@ -157,7 +157,7 @@ Partial Public Class BaL
         Me.TextBoxPOSregBAL = New System.Windows.Forms.TextBox()
         Me.GroupBoxPCards = New System.Windows.Forms.GroupBox()
         Me.checkBoxfoxintheBox = New System.Windows.Forms.CheckBox()
-        Me.chackBoxtalisman = New System.Windows.Forms.CheckBox()
+        Me.checkBoxtalisman = New System.Windows.Forms.CheckBox()
         Me.checkBoxchasingBack = New System.Windows.Forms.CheckBox()
         Me.checkBoxextraAttacker = New System.Windows.Forms.CheckBox()
         Me.checkBoxfreeRoaming = New System.Windows.Forms.CheckBox()
@@ -730,7 +730,7 @@ Partial Public Class BaL
         Me.TextBoxPOSregBAL.Location = New System.Drawing.Point(220, 97)
         Me.TextBoxPOSregBAL.Size = New System.Drawing.Size(50, 20)
         Me.GroupBoxPCards.Controls.Add(Me.checkBoxfoxintheBox)
-        Me.GroupBoxPCards.Controls.Add(Me.chackBoxtalisman)
+        Me.GroupBoxPCards.Controls.Add(Me.checkBoxtalisman)
         Me.GroupBoxPCards.Controls.Add(Me.checkBoxchasingBack)
         Me.GroupBoxPCards.Controls.Add(Me.checkBoxextraAttacker)
         Me.GroupBoxPCards.Controls.Add(Me.checkBoxfreeRoaming)
@@ -764,9 +764,9 @@ Partial Public Class BaL
         Me.checkBoxfoxintheBox.AutoSize = True
         Me.checkBoxfoxintheBox.Location = New System.Drawing.Point(10, 20)
         Me.checkBoxfoxintheBox.Text = "Fox in the Box"
-        Me.chackBoxtalisman.AutoSize = True
-        Me.chackBoxtalisman.Location = New System.Drawing.Point(165, 20)
-        Me.chackBoxtalisman.Text = "Talisman"
+        Me.checkBoxtalisman.AutoSize = True
+        Me.checkBoxtalisman.Location = New System.Drawing.Point(165, 20)
+        Me.checkBoxtalisman.Text = "Talisman"
         Me.checkBoxchasingBack.AutoSize = True
         Me.checkBoxchasingBack.Location = New System.Drawing.Point(320, 20)
         Me.checkBoxchasingBack.Text = "Chasing Back"

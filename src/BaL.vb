@@ -11,7 +11,7 @@ Partial Public Class BaL
     Private components As System.ComponentModel.IContainer
     Friend WithEvents GroupBoxPCards As System.Windows.Forms.GroupBox
     Friend WithEvents checkBoxfoxintheBox As System.Windows.Forms.CheckBox
-    Friend WithEvents chackBoxtalisman As System.Windows.Forms.CheckBox
+    Friend WithEvents checkBoxtalisman As System.Windows.Forms.CheckBox
     Friend WithEvents checkBoxchasingBack As System.Windows.Forms.CheckBox
     Friend WithEvents checkBoxextraAttacker As System.Windows.Forms.CheckBox
     Friend WithEvents checkBoxfreeRoaming As System.Windows.Forms.CheckBox
